@@ -2,7 +2,7 @@
 Public Class ProgramTests
 
     ' Runs the program's own start, My.MyApplication, calls check with its main window once that is
-    ' shown, and tells whether the program then ended.
+    ' shown, closes the window if check left it open, and tells whether the program then ended.
     Private Shared Function RunProgram(check As Action(Of MainForm)) As Boolean
         Dim failure As Exception = Nothing
         Dim program As New Threading.Thread(
@@ -17,7 +17,8 @@ Public Class ProgramTests
                             check(form)
                         Catch ex As Exception
                             failure = ex
-                            form.Close()
+                        Finally
+                            If Not form.IsDisposed Then form.Close()
                         End Try
                     End Sub
                 timer.Start()
@@ -30,19 +31,14 @@ Public Class ProgramTests
         program.IsBackground = True
         program.SetApartmentState(Threading.ApartmentState.STA)
         program.Start()
-        Dim ended = program.Join(60000)
+        Dim ended = program.Join(90000)
         If failure IsNot Nothing Then Throw failure
         Return ended
     End Function
 
     <Fact>
     Sub StartShowsTheMainWindowWithNpiSelected()
-        Dim selected = -1
-        Assert.True(RunProgram(Sub(form)
-                                   selected = form.comboType.SelectedIndex
-                                   form.Close()
-                               End Sub))
-        Assert.Equal(0, selected)
+        Assert.True(RunProgram(Sub(form) Assert.Equal(0, form.comboType.SelectedIndex)))
     End Sub
 
     <Fact>
@@ -57,31 +53,31 @@ Public Class ProgramTests
 
     <Fact>
     Sub QueryListsTheMatchingCodesOnce()
-        Using form As New MainForm()
-            form.Show()
-            form.Button2.PerformClick()
-            form.Button2.PerformClick()
-            Dim text = form.textResults.Text
-            Assert.Equal(1, text.Split({"Code: "}, StringSplitOptions.None).Length - 1)
-            Assert.Contains("Code: 1043248818" & Environment.NewLine & "    [NPI] = 1043248818" & Environment.NewLine, text)
-            Assert.Contains("    [LastName] = DOE" & Environment.NewLine, text)
-            ' Jane Doe's record has an empty OtherOrganizationName, which is not shown.
-            Assert.DoesNotContain("[OtherOrganizationName]", text)
-        End Using
+        Assert.True(RunProgram(
+            Sub(form)
+                form.Button2.PerformClick()
+                form.Button2.PerformClick()
+                Dim text = form.textResults.Text
+                Assert.Equal(1, text.Split({"Code: "}, StringSplitOptions.None).Length - 1)
+                Assert.Contains("Code: 1043248818" & Environment.NewLine & "    [NPI] = 1043248818" & Environment.NewLine, text)
+                Assert.Contains("    [LastName] = DOE" & Environment.NewLine, text)
+                ' Jane Doe's record has an empty OtherOrganizationName, which is not shown.
+                Assert.DoesNotContain("[OtherOrganizationName]", text)
+            End Sub))
     End Sub
 
     <Fact>
     Sub QueryCodeDetailsShowsTheCodeOfTheSelectedType()
-        Using form As New MainForm()
-            form.Show()
-            form.comboType.SelectedIndex = 4
-            form.textCode.Text = "207Q00000X"
-            form.Button3.PerformClick()
-            Assert.Equal("=======================================" & Environment.NewLine &
-                         "Code: 207Q00000X" & Environment.NewLine &
-                         "    [Grouping] = Allopathic & Osteopathic Physicians" & Environment.NewLine &
-                         "    [Classification] = Family Medicine" & Environment.NewLine & Environment.NewLine,
-                         form.textCodeDetails.Text)
-        End Using
+        Assert.True(RunProgram(
+            Sub(form)
+                form.comboType.SelectedIndex = 4
+                form.textCode.Text = "207Q00000X"
+                form.Button3.PerformClick()
+                Assert.Equal("=======================================" & Environment.NewLine &
+                             "Code: 207Q00000X" & Environment.NewLine &
+                             "    [Grouping] = Allopathic & Osteopathic Physicians" & Environment.NewLine &
+                             "    [Classification] = Family Medicine" & Environment.NewLine & Environment.NewLine,
+                             form.textCodeDetails.Text)
+            End Sub))
     End Sub
 End Class

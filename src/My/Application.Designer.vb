@@ -14,6 +14,10 @@ Namespace My
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+            ' Under Mono, a service call made on a thread with the WinForms synchronization context can
+            ' post its own completion to that thread while the thread waits for it, and time out. The
+            ' program has no asynchronous code of its own that needs the context.
+            Global.System.Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = False
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
