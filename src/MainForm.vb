@@ -33,6 +33,7 @@ Public Class MainForm
         Dim ObjWS As New PrireNia.wspHVLookupSoapClient
         Dim message As String
         Dim results() As PrireNia.WebServiceResult = ObjWS.Query(codeTypes(comboType.SelectedIndex), textQuery.Text, textToken.Text, message)
+        ObjWS.Close()
         ' Cleared on each run because ReportResult only appends.
         textResults.Text = String.Empty
         For ix As Integer = 0 To results.Length - 1
@@ -46,6 +47,7 @@ Public Class MainForm
         Dim ObjWS As New PrireNia.wspHVLookupSoapClient
         Dim message As String
         Dim result As PrireNia.WebServiceResult = ObjWS.QueryItem(codeTypes(comboType.SelectedIndex), textCode.Text, textToken.Text, message)
+        ObjWS.Close()
         textCodeDetails.Text = String.Empty
         ReportResult(result, textCodeDetails)
         Me.Cursor = Cursors.Arrow
