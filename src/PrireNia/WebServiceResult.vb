@@ -1,6 +1,3 @@
-Imports System.ComponentModel
-Imports System.Runtime.Serialization
-
 Namespace PrireNia
     
     ''' <summary>
