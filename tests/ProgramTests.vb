@@ -1,4 +1,5 @@
-' Jobs 1 to 4: the program as a user runs it, through its own start and its form's buttons.
+' Start, Query, Query Code Details and Close: the program as a user runs it, through its own start and
+' its form's buttons.
 Public Class ProgramTests
 
     ' Runs the program's own start, My.MyApplication, calls check with its main window once that is

@@ -1,4 +1,5 @@
-' Jobs 5 and 6, and the error paths of all four operations, through the client as configured.
+' QueryNPI and QueryNPIStrict, and the error paths of all four operations, through the client as
+' configured.
 Public Class ServiceTests
     Private Const Token = "TEST-TOKEN"
 
